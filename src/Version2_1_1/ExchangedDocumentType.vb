@@ -1,0 +1,127 @@
+Imports System.CodeDom.Compiler
+Imports System.ComponentModel
+Imports System.Diagnostics
+Imports System.Xml.Serialization
+
+Namespace Version2_1_1
+
+    <Serializable()>
+    <DebuggerStepThrough()>
+    <DesignerCategory("code")>
+    <XmlType(Namespace:="urn:un:unece:uncefact:data:standard:ReusableAggregateBusinessInformationEntity:100")>
+    <GeneratedCode("xsd", "4.8.3928.0")>
+    Partial Public Class ExchangedDocumentType
+
+        ''' <summary>
+        ''' Document header. Members are written in declaration order: ID, name, type code, issue
+        ''' date, copy flag, languages, notes, effective period.
+        ''' </summary>
+        Private idField As IDType
+
+        Private nameField As TextType
+
+        Private typeCodeField As DocumentCodeType
+
+        ''' <summary>
+        ''' A DateTimeType object, not System.DateTime.
+        ''' </summary>
+        Private issueDateTimeField As DateTimeType
+
+        Private copyIndicatorField As IndicatorType
+
+        ''' <summary>
+        ''' Several languages each write their own LanguageID element; a null array writes none.
+        ''' </summary>
+        Private languageIDField() As IDType
+
+        ''' <summary>
+        ''' Header notes use the same NoteType as line notes.
+        ''' </summary>
+        Private includedNoteField() As NoteType
+
+        Private effectiveSpecifiedPeriodField As SpecifiedPeriodType
+
+        '''<remarks/>
+        Public Property ID() As IDType
+            Get
+                Return Me.idField
+            End Get
+            Set(value As IDType)
+                Me.idField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property Name() As TextType
+            Get
+                Return Me.nameField
+            End Get
+            Set(value As TextType)
+                Me.nameField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property TypeCode() As DocumentCodeType
+            Get
+                Return Me.typeCodeField
+            End Get
+            Set(value As DocumentCodeType)
+                Me.typeCodeField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property IssueDateTime() As DateTimeType
+            Get
+                Return Me.issueDateTimeField
+            End Get
+            Set(value As DateTimeType)
+                Me.issueDateTimeField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property CopyIndicator() As IndicatorType
+            Get
+                Return Me.copyIndicatorField
+            End Get
+            Set(value As IndicatorType)
+                Me.copyIndicatorField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <XmlElement("LanguageID")>
+        Public Property LanguageID() As IDType()
+            Get
+                Return Me.languageIDField
+            End Get
+            Set(value As IDType())
+                Me.languageIDField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <XmlElement("IncludedNote")>
+        Public Property IncludedNote() As NoteType()
+            Get
+                Return Me.includedNoteField
+            End Get
+            Set(value As NoteType())
+                Me.includedNoteField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property EffectiveSpecifiedPeriod() As SpecifiedPeriodType
+            Get
+                Return Me.effectiveSpecifiedPeriodField
+            End Get
+            Set(value As SpecifiedPeriodType)
+                Me.effectiveSpecifiedPeriodField = value
+            End Set
+        End Property
+    End Class
+
+End Namespace

@@ -1,0 +1,3 @@
+Namespace Version2_3_3_FacturX
+
+End Namespace
