@@ -388,7 +388,7 @@ Namespace Global.SelviRex.Modules.Interfaces
                     If oFullName.Equals("System.DateTime", StringComparison.OrdinalIgnoreCase) Then
                         Dim str As String = Convert.ToString(Obj)
                         If IsDate(str) = True Then
-                            Dim dateinfo As Globalization.DateTimeFormatInfo = Globalization.CultureInfo.CreateSpecificCulture(Globalization.CultureInfo.InvariantCulture.Name).DateTimeFormat
+                            Dim dateinfo As Globalization.DateTimeFormatInfo = Globalization.CultureInfo.CreateSpecificCulture(Globalization.CultureInfo.InvariantCulture.Name).DateTimeFormat.Clone()
                             dateinfo.DateSeparator = ""
                             dateinfo.ShortDatePattern = "yyyyMMdd"
                             ' "d" uses the ShortDatePattern set above, giving eight digits in

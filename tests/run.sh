@@ -1,0 +1,23 @@
+#!/usr/bin/env bash
+# Builds the library, its stand-ins and the tests, then runs the tests under Mono.
+# Installs the Debian packages the tests need where they are missing.
+set -u
+cd "$(dirname "$0")/.."
+need=""
+command -v mono >/dev/null || need="$need mono-complete"
+if [ -n "$need" ]; then
+  apt-get update -q && DEBIAN_FRONTEND=noninteractive apt-get install -y -q $need || exit 1
+fi
+dotnet build tests/SelviRexModulesInterfacesZUGFeRD.Tests.vbproj -c Release -nologo -v q || exit 1
+packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+out=$(mktemp)
+MONO_IOMAP=all mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+  tests/bin/Release/net48/SelviRexModulesInterfacesZUGFeRD.Tests.dll -noshadow 2>&1 | tee "$out"
+summary=$(grep -E 'Total: [0-9]+' "$out" | tail -n 1)
+total=$(echo "$summary" | sed -E 's/.*Total: ([0-9]+).*/\1/')
+failed=$(echo "$summary" | sed -E 's/.*Failed: ([0-9]+).*/\1/')
+errors=$(echo "$summary" | sed -E 's/.*Errors: ([0-9]+).*/\1/')
+skipped=$(echo "$summary" | sed -E 's/.*Skipped: ([0-9]+).*/\1/')
+[ -n "$summary" ] || { total=0; failed=0; errors=1; skipped=0; }
+echo "$((total - failed - skipped)) passed, $((failed + errors)) failed"
+[ "$((failed + errors))" -eq 0 ] && [ "$total" -gt 0 ]
