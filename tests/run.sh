@@ -5,6 +5,8 @@ set -u
 cd "$(dirname "$0")/.."
 need=""
 command -v mono >/dev/null || need="$need mono-complete"
+dpkg -s libmono-sqlite4.0-cil >/dev/null 2>&1 || need="$need libmono-sqlite4.0-cil"
+dpkg -s libsqlite3-0 >/dev/null 2>&1 || need="$need libsqlite3-0"
 if [ -n "$need" ]; then
   apt-get update -q && DEBIAN_FRONTEND=noninteractive apt-get install -y -q $need || exit 1
 fi

@@ -78,6 +78,7 @@ Public Class SyncUsersMSSQL
                 If Not userExists Then
                     _logger.Debug("Creating new user for [{0}]", currentUser)
                     userId = CreateUser(currentUser)
+                    usersInGroup.Add(userId)
                     _logger.Debug("User created with Id [{0}]", userId)
                     _logger.Info("Added new User [{0}]", currentUser)
                     newUsers.Add(currentUser)
