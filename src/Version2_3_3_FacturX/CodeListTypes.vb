@@ -2,9 +2,8 @@ Imports System.Xml.Serialization
 
 Namespace Version2_3_3_FacturX
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
+    ' Agency identifiers of the qualified code types: each holds one code (6 = UN/ECE, 5 = ISO).
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -12,9 +11,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -22,9 +18,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -32,9 +25,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -42,9 +32,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -52,9 +39,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -62,9 +46,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -72,9 +53,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -82,9 +60,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -92,9 +67,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -102,9 +74,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -112,9 +81,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -122,9 +88,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -132,9 +95,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -142,9 +102,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -152,9 +109,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -162,9 +116,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -172,9 +123,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -182,9 +130,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -192,9 +137,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -202,9 +144,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -212,9 +151,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -222,9 +158,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -232,9 +165,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -242,9 +172,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -252,9 +179,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -262,9 +186,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -272,9 +193,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -282,9 +200,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -292,9 +207,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -302,9 +214,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -312,9 +221,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (6 = UN/ECE).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -322,9 +228,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("6")> Item6
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (5 = ISO).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
@@ -332,9 +235,6 @@ Namespace Version2_3_3_FacturX
         <XmlEnum("5")> Item5
     End Enum
 
-    ''' <summary>
-    ''' Identifies a designated agency (5 = ISO).
-    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),
      System.SerializableAttribute(),
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:un:unece:uncefact:data:standard:QualifiedDataType:100")>
