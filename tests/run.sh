@@ -5,6 +5,7 @@ set -u
 cd "$(dirname "$0")/.."
 need=""
 command -v mono >/dev/null || need="$need mono-complete"
+command -v slapd >/dev/null || [ -x /usr/sbin/slapd ] || need="$need slapd ldap-utils"
 if [ -n "$need" ]; then
   apt-get update -q && DEBIAN_FRONTEND=noninteractive apt-get install -y -q $need || exit 1
 fi
