@@ -47,4 +47,18 @@ Public Class ActiveDirectoryTests
         Assert.Equal("", oAttributes("bernd"))
         Assert.Equal("COMMENT=Auditor", oAttributes("carla"))
     End Sub
+
+    <Fact>
+    Public Sub SyncUsersForGroup_WritesTheGroupsUsersIntoTheDatabase()
+        Using oDb As New SqlServerStandIn()
+            Dim oGroupId = oDb.Execute("INSERT INTO TBDD_GROUPS (NAME, AD_SYNC, ACTIVE) VALUES (@p0, 1, 1)", "Accounting")
+            Dim oMappings As New List(Of AttributeMapping) From {New AttributeMapping With {.AttributeName = "description", .MSSQLColumn = "DEPARTMENT"}}
+
+            Dim oUsers = _ad.SyncUsersForGroup("Accounting", oMappings, oDb.MSSQL)
+
+            Assert.Equal({"anna", "carla"}, oUsers.Select(Function(u) u.samAccountName).OrderBy(Function(n) n).ToArray())
+            Dim oRows = oDb.Query("SELECT u.USERNAME, u.PRENAME, u.EMAIL, u.DEPARTMENT FROM TBDD_GROUPS_USER gu JOIN TBDD_USER u ON u.GUID = gu.USER_ID WHERE gu.GROUP_ID = @p0 ORDER BY 1", oGroupId)
+            Assert.Equal({"ANNA|Anna|anna@selvirex.local|", "CARLA|Carla||Auditor"}, oRows.Select(Function(r) String.Join("|", r)).ToArray())
+        End Using
+    End Sub
 End Class
