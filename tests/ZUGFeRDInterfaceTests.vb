@@ -103,7 +103,7 @@ Public Class ZUGFeRDInterfaceTests
         Assert.Equal(ZUGFeRDInterface.ZUGFERD_SPEC_2_3x, o23.Specification)
         Assert.Equal(ZUGFeRDInterface.XMLSCHEMA_ZUGFERD_233, o23.UsedXMLSchema)
 
-        Dim oUblFile = New FileInfo(Path.Combine(DataFolder, "ubl-invoice.xml"))
+        Dim oUblFile = New FileInfo(Path.Combine(DataFolder, "invoice-ubl.xml"))
         Assert.Equal(ErrorCodes.UnsupportedFerdException, Fails(Of Exceptions.ZUGFeRDExecption)(Sub() NewInterface().GetSerializedXMLContentFromFile(oUblFile)).ErrorCode)
         Dim oUbl = NewInterface(New ZUGFeRDInterface.ZugferdOptions With {.AllowPeppol_3_x_Schema = True}).GetSerializedXMLContentFromFile(oUblFile)
         Assert.Equal(ZUGFeRDInterface.UBL_SPEC_21, oUbl.Specification)
