@@ -13,6 +13,7 @@ if [ -n "$need" ]; then
   apt-get update -q && DEBIAN_FRONTEND=noninteractive apt-get install -y -q $need || exit 1
 fi
 dotnet build tests/SelviRexModulesInterfacesZUGFeRD.Tests.vbproj -c Release -nologo -v q || exit 1
+dotnet build example/Example.vbproj -c Release -nologo -v q || exit 1
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 out=$(mktemp)
 MONO_IOMAP=all mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
