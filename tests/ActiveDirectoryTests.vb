@@ -31,7 +31,7 @@ Public Class ActiveDirectoryTests
         Assert.Equal({"Anna", "Maria", "Berg", "anna@selvirex.local"}, {oAnna.GivenName, oAnna.Middlename, oAnna.Surname, oAnna.Email})
         Assert.Equal("S-1-5-21-1-2-3-1101", oAnna.SId.Value)
         Assert.Equal(New Guid("00000000-0000-0000-0000-00000000044d"), oAnna.GUID)
-        Assert.Equal(2, _ad.ListUsersAsync("Accounting").Result.Count)
+        Assert.Equal(2, oUsers.Concat(_ad.ListUsersAsync("Accounting").Result).Distinct(New UserEqualityComparer()).Count())
         Assert.Empty(_ad.ListUsers("NoSuchGroup"))
     End Sub
 

@@ -7,12 +7,11 @@ Namespace Global.SelviRex.Modules.Database
     ''' </summary>
     Public Class MSSQLServer
         Private ReadOnly _logger As Logger
-
-        Public ReadOnly Property ConnectionString As String
+        Private ReadOnly _connectionString As String
 
         Public Sub New(LogConfig As LogConfig, ConnectionString As String)
             _logger = LogConfig.GetLogger()
-            Me.ConnectionString = ConnectionString
+            _connectionString = ConnectionString
         End Sub
 
         ''' <summary>
@@ -20,7 +19,7 @@ Namespace Global.SelviRex.Modules.Database
         ''' </summary>
         Public Function GetScalarValue(SqlCommand As String) As Object
             Try
-                Using oConnection As New SqlConnection(ConnectionString)
+                Using oConnection As New SqlConnection(_connectionString)
                     oConnection.Open()
                     Using oCommand As New SqlCommand(SqlCommand, oConnection)
                         Return oCommand.ExecuteScalar()
@@ -38,7 +37,7 @@ Namespace Global.SelviRex.Modules.Database
         ''' </summary>
         Public Function ExecuteNonQuery(SqlCommand As String) As Boolean
             Try
-                Using oConnection As New SqlConnection(ConnectionString)
+                Using oConnection As New SqlConnection(_connectionString)
                     oConnection.Open()
                     Using oCommand As New SqlCommand(SqlCommand, oConnection)
                         oCommand.ExecuteNonQuery()

@@ -8,7 +8,6 @@ Namespace Global.SelviRex.Modules.Logging
         Friend ReadOnly WriteLock As New Object
 
         Public ReadOnly Property LogPath As String
-        Public Property Debug As Boolean = True
 
         Public Sub New(LogPath As String)
             Me.LogPath = LogPath

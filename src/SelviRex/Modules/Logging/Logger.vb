@@ -12,7 +12,7 @@ Namespace Global.SelviRex.Modules.Logging
         End Sub
 
         Public Sub Debug(Message As String, ParamArray Args As Object())
-            If _logConfig.Debug Then Write("DEBUG", Message, Args)
+            Write("DEBUG", Message, Args)
         End Sub
 
         Public Sub Info(Message As String, ParamArray Args As Object())
