@@ -108,8 +108,7 @@ Namespace Global.SelviRex.Modules.Interfaces
                     End Try
 
                     ' The row count comes from the first item in the group that returns any
-                    ' values. It is the raw count, taken before GetFinalPropValue drops entries
-                    ' that resolve to Nothing.
+                    ' values. GetFinalPropValue keeps one entry per element, so rows stay aligned.
                     If xGroupCount = 0 Then xGroupCount = oPropertyValue.Count
 
                     oPropertyValue = GetFinalPropValue(oPropertyValue)
@@ -424,10 +423,7 @@ Namespace Global.SelviRex.Modules.Interfaces
         Function GetFinalPropValue(List As List(Of Object)) As List(Of Object)
             Dim oResult As New List(Of Object)
             For Each Entry In List
-                Dim oFinalPropValue As String = DoGetFinalPropValue(Entry)
-                If Not IsNothing(oFinalPropValue) Then
-                    oResult.Add(oFinalPropValue)
-                End If
+                oResult.Add(DoGetFinalPropValue(Entry))
             Next
             Return oResult
         End Function
@@ -460,7 +456,7 @@ Namespace Global.SelviRex.Modules.Interfaces
                     ' Nothing, so its entry is kept.
                     Return String.Empty
                 End If
-                Return Value.ToString
+                Return Convert.ToString(Value, Globalization.CultureInfo.InvariantCulture)
             End If
         End Function
 
