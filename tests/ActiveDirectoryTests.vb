@@ -8,6 +8,8 @@ Public Class ActiveDirectoryTests
         Assert.True(_ad.Authenticate())
         Assert.True(_ad.Authenticate("anna", "anna-secret"))
         Assert.False(_ad.Authenticate("anna", "wrong"))
+        Assert.False(_ad.Authenticate("anna", ""))
+        Assert.False(_ad.Authenticate("bernd", "bernd-secret"))
         Assert.False(New ActiveDirectoryInterface(TestLog.Config, "LDAP://OU=Nowhere,DC=selvirex,DC=local").Authenticate())
     End Sub
 

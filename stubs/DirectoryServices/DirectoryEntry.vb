@@ -85,7 +85,20 @@ Public Class DirectoryEntry
             Dim oFound = oConnection.Search(BaseDn(oConnection), LdapConnection.SCOPE_SUB, $"(sAMAccountName={EscapeFilterValue(oName)})", {"1.1"}, False)
             If oFound.hasMore() Then oUser = oFound.next().DN
         End If
-        oConnection.Bind(LdapConnection.Ldap_V3, oUser, CStr(Password))
+        ' A domain controller refuses a named bind with an empty password (LDAP takes it as anonymous) and a
+        ' disabled account's bind (userAccountControl bit 2, ACCOUNTDISABLE), as invalid credentials.
+        Dim oRefused = Not String.IsNullOrEmpty(oUser) AndAlso String.IsNullOrEmpty(Password)
+        If Not oRefused Then
+            oConnection.Bind(LdapConnection.Ldap_V3, oUser, CStr(Password))
+            If Not String.IsNullOrEmpty(oUser) Then
+                Dim oControl = oConnection.Read(oUser, {"userAccountControl"}).getAttribute("userAccountControl")
+                oRefused = oControl IsNot Nothing AndAlso (CInt(oControl.StringValue) And 2) <> 0
+            End If
+        End If
+        If oRefused Then
+            oConnection.Disconnect()
+            Throw New LdapException("Invalid Credentials", LdapException.INVALID_CREDENTIALS, Nothing)
+        End If
         Return oConnection
     End Function
 
