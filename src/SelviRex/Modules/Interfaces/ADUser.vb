@@ -21,8 +21,9 @@ Public Class ADUser
     Public CustomAttributes As List(Of CustomAttribute)
 
     Public Overrides Function Equals(ByVal obj As Object) As Boolean
-        Dim user As ADUser = DirectCast(obj, ADUser)
-        Return CBool(user.samAccountName)
+        Dim user As ADUser = TryCast(obj, ADUser)
+        If user Is Nothing Then Return False
+        Return String.Equals(samAccountName, user.samAccountName)
     End Function
 
     Public Overrides Function ToString() As String
