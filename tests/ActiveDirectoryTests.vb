@@ -34,6 +34,7 @@ Public Class ActiveDirectoryTests
         Assert.Equal("S-1-5-21-1-2-3-1101", oAnna.SId.Value)
         Assert.Equal(New Guid("00000000-0000-0000-0000-00000000044d"), oAnna.GUID)
         Assert.Equal(2, oUsers.Concat(_ad.ListUsersAsync("Accounting").Result).Distinct(New UserEqualityComparer()).Count())
+        Assert.Contains(New ADUser With {.samAccountName = "carla"}, oUsers)
         Assert.Empty(_ad.ListUsers("NoSuchGroup"))
     End Sub
 

@@ -14,6 +14,8 @@ Public Enum AuthenticationTypes
 End Enum
 
 Public Class DirectoryEntry
+    Inherits System.ComponentModel.Component
+
     Private Const LDAP_PREFIX As String = "LDAP://"
 
     Public Property Path As String

@@ -9,6 +9,8 @@ Public Enum SearchScope
 End Enum
 
 Public Class DirectorySearcher
+    Inherits System.ComponentModel.Component
+
     ' Octet-string attributes: their values come as byte arrays, all others as strings.
     Private Shared ReadOnly BinaryAttributes As String() = {"objectSid", "objectGUID"}
 
@@ -72,6 +74,13 @@ End Class
 
 Public Class SearchResultCollection
     Inherits List(Of SearchResult)
+    Implements IDisposable
+
+    ''' <summary>
+    ''' The results are read in full before FindAll returns, so nothing is left to release.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
 End Class
 
 Public Class SearchResult

@@ -88,9 +88,17 @@ Namespace Global.SelviRex.Modules.Interfaces
                 ' A DirectoryEntry does not contact the server when it is constructed.
                 ' RefreshCache forces the bind, so bad credentials or an unreachable path surface
                 ' here.
-                root.RefreshCache()
+                Try
+                    root.RefreshCache()
+                Catch
+                    root.Dispose()
+                    Throw
+                End Try
 
                 ' _rootNode is set only after a successful bind. Until then it stays Nothing.
+                If Me._rootNode IsNot Nothing Then
+                    Me._rootNode.Dispose()
+                End If
                 Me._rootNode = root
 
                 Return True
@@ -105,8 +113,16 @@ Namespace Global.SelviRex.Modules.Interfaces
         Public Function Authenticate(Username As String, Password As String) As Boolean
             Try
                 Dim root As DirectoryEntry = GetRootNode(Username, Password)
-                root.RefreshCache()
+                Try
+                    root.RefreshCache()
+                Catch
+                    root.Dispose()
+                    Throw
+                End Try
 
+                If Me._rootNode IsNot Nothing Then
+                    Me._rootNode.Dispose()
+                End If
                 Me._rootNode = root
 
                 Return True
@@ -126,18 +142,20 @@ Namespace Global.SelviRex.Modules.Interfaces
         Public Function ListGroups(RootNode As DirectoryEntry, Optional Query As String = "(&(objectClass=group) (samAccountName=*))") As List(Of ADGroup)
             Dim resultGroups As New List(Of ADGroup)
             Try
-                Dim searcher As New DirectorySearcher(RootNode)
-                searcher.SearchScope = SearchScope.Subtree
-                ' Results beyond SEARCH_LIMIT are dropped without an error.
-                searcher.SizeLimit = SEARCH_LIMIT
+                Using searcher As New DirectorySearcher(RootNode)
+                    searcher.SearchScope = SearchScope.Subtree
+                    ' Results beyond SEARCH_LIMIT are dropped without an error.
+                    searcher.SizeLimit = SEARCH_LIMIT
 
-                searcher.Filter = Query
+                    searcher.Filter = Query
 
-                Dim results = searcher.FindAll()
+                    Using results = searcher.FindAll()
 
-                Me._logger.Info("Found {0} Groups.", results.Count)
+                        Me._logger.Info("Found {0} Groups.", results.Count)
 
-                Return Me.GroupResultsToList(results)
+                        Return Me.GroupResultsToList(results)
+                    End Using
+                End Using
             Catch e As Exception
                 Me._logger.Error(e)
                 Return resultGroups
@@ -174,46 +192,47 @@ Namespace Global.SelviRex.Modules.Interfaces
                                             ' The member is reloaded as UserPrincipalEx by
                                             ' sAMAccountName so that extra attributes can be read.
                                             ' The result may be Nothing.
-                                            Dim ADUserEx As UserPrincipalEx = UserPrincipalEx.FindByIdentity(context, IdentityType.SamAccountName, oUser.SamAccountName)
-                                            Dim oCustomAttributes As New List(Of ADUser.CustomAttribute)
+                                            Using ADUserEx As UserPrincipalEx = UserPrincipalEx.FindByIdentity(context, IdentityType.SamAccountName, oUser.SamAccountName)
+                                                Dim oCustomAttributes As New List(Of ADUser.CustomAttribute)
 
-                                            Dim pass As Boolean = FindUserWithFilter(ADUserEx, Filter)
+                                                Dim pass As Boolean = ADUserEx Is Nothing OrElse FindUserWithFilter(ADUserEx, Filter)
 
-                                            If pass = False Then
-                                                Me._logger.Debug("User [{0}] was skipped out due to user filter.", ADUserEx.SamAccountName)
-                                                Continue For
-                                            Else
-                                                Me._logger.Debug("User [{0}] passed the filter.", ADUserEx.SamAccountName)
-                                            End If
+                                                If pass = False Then
+                                                    Me._logger.Debug("User [{0}] was skipped out due to user filter.", ADUserEx.SamAccountName)
+                                                    Continue For
+                                                Else
+                                                    Me._logger.Debug("User [{0}] passed the filter.", oUser.SamAccountName)
+                                                End If
 
-                                            If ADUserEx IsNot Nothing Then
-                                                For Each Mapping As AttributeMapping In AttributeMappings
-                                                    Dim attributeValue As String = ADUserEx.GetAttributeValue(Mapping.AttributeName)
+                                                If ADUserEx IsNot Nothing Then
+                                                    For Each Mapping As AttributeMapping In AttributeMappings
+                                                        Dim attributeValue As String = ADUserEx.GetAttributeValue(Mapping.AttributeName)
 
-                                                    ' Nothing also compares equal to String.Empty here.
-                                                    ' Absent or empty attributes are left out of
-                                                    ' CustomAttributes rather than stored as empty
-                                                    ' values.
-                                                    If attributeValue <> String.Empty Then
-                                                        Me._logger.Debug("Attribute [{0}] is not empty.", Mapping.AttributeName)
-                                                        oCustomAttributes.Add(New ADUser.CustomAttribute() With {
-                                                                .Name = Mapping.AttributeName,
-                                                                .Value = attributeValue,
-                                                                .FirebirdSyskey = Mapping.FirebirdSyskey,
-                                                                .MSSQLColumn = Mapping.MSSQLColumn})
-                                                    Else
-                                                        Me._logger.Debug("Attribute [{0}] is empty.", Mapping.AttributeName)
-                                                        Continue For
-                                                    End If
-                                                Next
-                                            Else
-                                                Me._logger.Debug("Could not fetch CustomAttributes for user [{0}]", oUser)
-                                            End If
+                                                        ' Nothing also compares equal to String.Empty here.
+                                                        ' Absent or empty attributes are left out of
+                                                        ' CustomAttributes rather than stored as empty
+                                                        ' values.
+                                                        If attributeValue <> String.Empty Then
+                                                            Me._logger.Debug("Attribute [{0}] is not empty.", Mapping.AttributeName)
+                                                            oCustomAttributes.Add(New ADUser.CustomAttribute() With {
+                                                                    .Name = Mapping.AttributeName,
+                                                                    .Value = attributeValue,
+                                                                    .FirebirdSyskey = Mapping.FirebirdSyskey,
+                                                                    .MSSQLColumn = Mapping.MSSQLColumn})
+                                                        Else
+                                                            Me._logger.Debug("Attribute [{0}] is empty.", Mapping.AttributeName)
+                                                            Continue For
+                                                        End If
+                                                    Next
+                                                Else
+                                                    Me._logger.Debug("Could not fetch CustomAttributes for user [{0}]", oUser)
+                                                End If
 
-                                            Me._logger.Debug("Trying to add User [{0}] to user list", oUser)
+                                                Me._logger.Debug("Trying to add User [{0}] to user list", oUser)
 
-                                            Dim u As New ADUser() With {.SId = oUser.Sid, .samAccountName = oUser.SamAccountName, .Middlename = oUser.MiddleName, .GivenName = oUser.GivenName, .Surname = oUser.Surname, .GUID = oUser.Guid.Value, .Email = oUser.EmailAddress, .CustomAttributes = oCustomAttributes}
-                                            resultUsers.Add(u)
+                                                Dim u As New ADUser() With {.SId = oUser.Sid, .samAccountName = oUser.SamAccountName, .Middlename = oUser.MiddleName, .GivenName = oUser.GivenName, .Surname = oUser.Surname, .GUID = oUser.Guid.Value, .Email = oUser.EmailAddress, .CustomAttributes = oCustomAttributes}
+                                                resultUsers.Add(u)
+                                            End Using
 
                                         End If
                                     Catch ex As Exception
@@ -264,39 +283,42 @@ Namespace Global.SelviRex.Modules.Interfaces
 
                 ' Secure binding with Nothing credentials uses the process identity. Credentials
                 ' passed to Authenticate are not used here.
-                Dim oDirectoryEntry As New DirectoryEntry(sLDAPPath & oRootPath) With {.Username = Nothing, .Password = Nothing, .AuthenticationType = AuthenticationTypes.Secure}
+                Using oDirectoryEntry As New DirectoryEntry(sLDAPPath & oRootPath) With {.Username = Nothing, .Password = Nothing, .AuthenticationType = AuthenticationTypes.Secure}
 
-                Me._logger.Debug("FindUserWithFilter: got oDirectoryEntry (Path): [{0}]", sLDAPPath & oRootPath)
+                    Me._logger.Debug("FindUserWithFilter: got oDirectoryEntry (Path): [{0}]", sLDAPPath & oRootPath)
 
-                ' VB string comparison treats Nothing as equal to String.Empty, so a Nothing
-                ' filter also lets every user pass.
-                If pFilter = String.Empty Then
-                    Me._logger.Debug("FindUserWithFilter: Filter was empty, returning True for User [{0}]", pUser.SamAccountName)
-                    Return True
-                End If
-
-                ' The placeholder is replaced with the user's sAMAccountName. A filter without it
-                ' can match any entry under the OU.
-                If pFilter.Contains(sPremed) Then
-                    pFilter = pFilter.Replace(sPremed, pUser.SamAccountName)
-                    Me._logger.Debug("FindUserWithFilter: Filter.Contains(oPlaceholder) [{0}]", pFilter)
-                Else
-                    Me._logger.Warn("FindUserWithFilter: Placeholder [{0}] was not found in filter. Results may not be correct.")
-                End If
-
-                Dim oDirectorySearcher As New DirectorySearcher(oDirectoryEntry, pFilter)
-
-                Me._logger.Debug("FindUserWithFilter: oSearcher created! Now executing DirectoryServices.SearchResult with .FindOne ...")
-
-                Dim oResult As SearchResult = oDirectorySearcher.FindOne()
-
-                If oResult IsNot Nothing Then
-
-                    If oResult.Path.Replace(sLDAPPath, String.Empty) = pUser.DistinguishedName Then
-                        Me._logger.Debug("FindUserWithFilter: We have an oResult - oResult.Path: [{0}]", oResult.Path)
+                    ' VB string comparison treats Nothing as equal to String.Empty, so a Nothing
+                    ' filter also lets every user pass.
+                    If pFilter = String.Empty Then
+                        Me._logger.Debug("FindUserWithFilter: Filter was empty, returning True for User [{0}]", pUser.SamAccountName)
                         Return True
                     End If
-                End If
+
+                    ' The placeholder is replaced with the user's sAMAccountName. A filter without it
+                    ' can match any entry under the OU.
+                    If pFilter.Contains(sPremed) Then
+                        pFilter = pFilter.Replace(sPremed, pUser.SamAccountName)
+                        Me._logger.Debug("FindUserWithFilter: Filter.Contains(oPlaceholder) [{0}]", pFilter)
+                    Else
+                        Me._logger.Warn("FindUserWithFilter: Placeholder [{0}] was not found in filter. Results may not be correct.")
+                    End If
+
+                    Using oDirectorySearcher As New DirectorySearcher(oDirectoryEntry, pFilter)
+
+                        Me._logger.Debug("FindUserWithFilter: oSearcher created! Now executing DirectoryServices.SearchResult with .FindOne ...")
+
+                        Dim oResult As SearchResult = oDirectorySearcher.FindOne()
+
+                        If oResult IsNot Nothing Then
+
+                            If oResult.Path.Replace(sLDAPPath, String.Empty) = pUser.DistinguishedName Then
+                                Me._logger.Debug("FindUserWithFilter: We have an oResult - oResult.Path: [{0}]", oResult.Path)
+                                Return True
+                            End If
+                        End If
+
+                    End Using
+                End Using
 
                 Return False
 
