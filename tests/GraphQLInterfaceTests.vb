@@ -62,9 +62,13 @@ Public Class GraphQLInterfaceTests
     End Function
 
     <Fact>
-    Public Sub Certificate_FoundByFingerprint_NothingForAnUnknownOne()
+    Public Sub Certificate_FoundByFingerprint_NothingForAnUnknownOneThatStillLogsIn()
         Assert.Equal(_fixture.Certificate.Thumbprint, Client(_fixture.Certificate.Thumbprint).Certificate?.Thumbprint)
-        Assert.Null(Client(New String("0"c, 40)).Certificate)
+        Dim oWithout = Client(New String("0"c, 40))
+        Assert.Null(oWithout.Certificate)
+        Using oResponse = oWithout.Login()
+            Assert.Equal(HttpStatusCode.OK, oResponse.StatusCode)
+        End Using
     End Sub
 
     <Fact>

@@ -239,7 +239,7 @@ Namespace Global.SelviRex.Modules.Interfaces
                 request.ContentType = "application/json"
                 ' Callers must write exactly PostData.Length bytes to the request stream.
                 request.ContentLength = PostData.Length
-                request.ClientCertificates.Add(_certificate)
+                If _certificate IsNot Nothing Then request.ClientCertificates.Add(_certificate)
                 ' Reusing one container sends the login session cookie with later requests.
                 request.CookieContainer = GetCookies()
                 ' A Nothing proxy skips the system default proxy, so without a set Proxy the
@@ -249,8 +249,8 @@ Namespace Global.SelviRex.Modules.Interfaces
                     request.Proxy = Nothing
                 Else
                     request.Proxy = Me.Proxy
-                    ' Credentials are only attached when a proxy is set.
-                    request.Credentials = Me.Credentials
+                    ' Credentials are only attached to the proxy when a proxy is set.
+                    If Me.Credentials IsNot Nothing Then request.Proxy.Credentials = Me.Credentials
                 End If
                 Return request
 
