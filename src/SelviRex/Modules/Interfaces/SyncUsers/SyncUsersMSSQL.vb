@@ -122,7 +122,7 @@ Public Class SyncUsersMSSQL
             usersInGroupString = 0
         End If
 
-        Dim deleteQuery As String = "DELETE FROM TBDD_GROUPS_USER WHERE USER_ID NOT IN ({0}) AND GROUP_ID = {1}"
+        Dim deleteQuery As String = "DELETE FROM TBDD_GROUPS_USER WHERE USER_ID NOT IN ({0}) AND GROUP_ID = {1}; SELECT @@ROWCOUNT"
         deleteQuery = String.Format(deleteQuery, usersInGroupString, groupId)
         Dim deleteResult = _mssql.GetScalarValue(deleteQuery)
 
@@ -240,7 +240,7 @@ Public Class SyncUsersMSSQL
                 query = String.Format(query, prename, surname, username, email, ADDED_WHO)
                 Dim result As Boolean = _mssql.ExecuteNonQuery(query)
                 If result Then
-                    userId = _mssql.GetScalarValue("SELECT MAX(GUID) FROM TBDD_USER")
+                    userId = GetUserId(User.samAccountName)
                     Return userId
                 Else
                     Throw New Exception(String.Format("Error while inserting user {0}!", User.samAccountName))
