@@ -85,6 +85,7 @@ Public Class ZUGFeRDInterfaceTests
         Dim oPdf = TestPdf.Build(TestPdf.Attachment("ZUGFeRD-invoice.xml", Encoding.UTF8.GetBytes(oXml)))
 
         Dim oError = Fails(Of Exceptions.ValidationException)(Sub() NewInterface().ExtractZUGFeRDFileWithGDPicture(New MemoryStream(oPdf)))
+        Fails(Of Exceptions.ValidationException)(Sub() NewInterface().GetSerializedXMLContentFromFile(New FileInfo(TempFile("bad-date.xml", Encoding.UTF8.GetBytes(oXml)))))
 
         Assert.Equal(ErrorCodes.ValidationException, oError.ErrorCode)
         Assert.Equal({"DateTimeString=20241350", "DuePayableAmount=119,00", "GrandTotalAmount=119,00"},

@@ -183,8 +183,9 @@ Namespace Global.SelviRex.Modules.Interfaces
                 Throw New Exceptions.ZUGFeRDExecption(ErrorCodes.UnsupportedFerdException, "Datei ist eine ungültige XML Datei.")
             End Try
 
-            ' ValidationErrors is still the fresh empty list at this point, so the call goes on to
+            ' The loaded XML is validated first, and only a document without errors goes on to
             ' deserialization.
+            lZugferdResult = ValidateZUGFeRDDocument(lZugferdResult)
             If lZugferdResult.ValidationErrors.Any Then
                 Throw New Exceptions.ValidationException With {.ValidationErrors = lZugferdResult.ValidationErrors}
             Else
