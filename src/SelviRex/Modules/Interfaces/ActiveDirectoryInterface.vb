@@ -256,13 +256,13 @@ Namespace Global.SelviRex.Modules.Interfaces
         End Function
 
         Private Function GetPartFromFirstOU(dnString As String) As String
-            Dim oPremed As String = "OU="
+            Dim oOUPrefix As String = "OU="
 
             ' Returns the DN from the first "OU=" onwards. For example,
             ' "CN=u1,OU=Staff,DC=ex,DC=local" gives "OU=Staff,DC=ex,DC=local". The match is
             ' case-sensitive, so "ou=" is not found. A user with no OU in its DN gets the fixed
             ' sentinel string as its path.
-            Dim i = dnString.IndexOf(oPremed)
+            Dim i = dnString.IndexOf(oOUPrefix)
             If i <> -1 Then
                 Return dnString.Substring(i)
             Else
@@ -278,7 +278,7 @@ Namespace Global.SelviRex.Modules.Interfaces
 
                 Me._logger.Debug("FindUserWithFilter: pUser.DistinguishedName: [{0}]", pUser.DistinguishedName)
                 Me._logger.Debug("FindUserWithFilter: oRootPath from User.DistinguishedName: [{0}]", oRootPath)
-                Dim sPremed As String = "@SAMACCOUNTNAME"
+                Dim sPlaceholder As String = "@SAMACCOUNTNAME"
                 Dim sLDAPPath As String = "LDAP://"
 
                 ' Secure binding with Nothing credentials uses the process identity. Credentials
@@ -296,8 +296,8 @@ Namespace Global.SelviRex.Modules.Interfaces
 
                     ' The placeholder is replaced with the user's sAMAccountName. A filter without it
                     ' can match any entry under the OU.
-                    If pFilter.Contains(sPremed) Then
-                        pFilter = pFilter.Replace(sPremed, pUser.SamAccountName)
+                    If pFilter.Contains(sPlaceholder) Then
+                        pFilter = pFilter.Replace(sPlaceholder, pUser.SamAccountName)
                         Me._logger.Debug("FindUserWithFilter: Filter.Contains(oPlaceholder) [{0}]", pFilter)
                     Else
                         Me._logger.Warn("FindUserWithFilter: Placeholder [{0}] was not found in filter. Results may not be correct.")
