@@ -170,7 +170,7 @@ Namespace Global.SelviRex.Modules.Interfaces
                             End If
                         End If
 
-                        If oItemColumnName = "INVOICE_CURRENCY" Or oItemType = 4 Then
+                        If oItemColumnName = "INVOICE_CURRENCY" Or oItemType = Item_Types.ListType Then
                             Dim str As String = oPropertyValue.ToString
                             ' Every occurrence of "Item" is removed, so "ItemEUR" becomes "EUR".
                             If str.Contains("Item") Then str = str.Replace("Item", "")
@@ -209,7 +209,6 @@ Namespace Global.SelviRex.Modules.Interfaces
 
                 Dim oItemTableName = PropertyWithXMLPath.Value.TableName
                 Dim oIsRequired As Boolean = PropertyWithXMLPath.Value.IsRequired
-                Dim oDescription2 As String = PropertyWithXMLPath.Value.Description
                 Dim oItemType As Integer = PropertyWithXMLPath.Value.ItemType
                 Dim oEN16931_ID As String = PropertyWithXMLPath.Value.EN16931_ID
 
@@ -228,11 +227,11 @@ Namespace Global.SelviRex.Modules.Interfaces
                     ElseIf TypeOf oPropertyValue Is List(Of Object) Then
                         ' Only the first value is used. Any further values of an ungrouped path
                         ' are ignored.
-                        Select Case DirectCast(oPropertyValue, List(Of Object)).Count
+                        Select Case oPropertyValue.Count
                             Case 0
                                 oValueString = Nothing
                             Case Else
-                                oValueString = DirectCast(oPropertyValue, List(Of Object)).Item(0)
+                                oValueString = oPropertyValue.Item(0)
                                 ' A nested list means the path fanned out over an array, which
                                 ' yields one list per element. That result is treated as no value.
                                 If TypeOf oValueString Is List(Of Object) Then
@@ -259,7 +258,7 @@ Namespace Global.SelviRex.Modules.Interfaces
                     End If
                 Else
 
-                    If oItemColumnName = "INVOICE_CURRENCY" Or oItemType = 4 Then
+                    If oItemColumnName = "INVOICE_CURRENCY" Or oItemType = Item_Types.ListType Then
                         Dim str As String = oValueString.ToString
                         If str.Contains("Item") Then str = str.Replace("Item", "")
                         oValueString = str
@@ -267,7 +266,7 @@ Namespace Global.SelviRex.Modules.Interfaces
 
                     Dim oValidProperty = New ValidProperty
                     oValidProperty.MessageId = MessageId
-                    oValidProperty.Description = oDescription2
+                    oValidProperty.Description = oDescription
                     oValidProperty.Value = oValueString
                     oValidProperty.TableName = oItemTableName
                     oValidProperty.TableColumn = oItemColumnName
