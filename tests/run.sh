@@ -17,7 +17,10 @@ dotnet build example/Example.vbproj -c Release -nologo -v q || exit 1
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 out=$(mktemp)
 MONO_IOMAP=all mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-  tests/bin/Release/net48/SelviRexModulesInterfacesZUGFeRD.Tests.dll -noshadow 2>&1 | tee "$out"
+  tests/bin/Release/net48/SelviRexModulesInterfacesZUGFeRD.Tests.dll -noshadow >"$out" 2>&1
+# A slapd left behind by a runner that died would hold a pipe open; it writes into the file instead.
+pkill -f "/selvirex-slapd-" 2>/dev/null
+cat "$out"
 summary=$(grep -E 'Total: [0-9]+' "$out" | tail -n 1)
 total=$(echo "$summary" | sed -E 's/.*Total: ([0-9]+).*/\1/')
 failed=$(echo "$summary" | sed -E 's/.*Failed: ([0-9]+).*/\1/')

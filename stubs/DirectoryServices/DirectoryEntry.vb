@@ -35,8 +35,16 @@ Public Class DirectoryEntry
         Try
             oConnection.Read(BaseDn(oConnection))
         Finally
-            oConnection.Disconnect()
+            Close(oConnection)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Ends the session with an unbind and leaves closing the socket to the server. Disconnect would close the
+    ''' stream under the library's reader thread, which may then fail outside any handler and end the process.
+    ''' </summary>
+    Friend Shared Sub Close(Connection As LdapConnection)
+        Connection.SendRequest(New LdapUnbindRequest(Nothing), Nothing)
     End Sub
 
     ''' <summary>
@@ -81,26 +89,28 @@ Public Class DirectoryEntry
 
         Dim oConnection As New LdapConnection()
         oConnection.Connect(oHost, oPort)
-        Dim oUser As String = Username
-        If Not String.IsNullOrEmpty(oUser) AndAlso Not oUser.Contains("=") Then
-            Dim oName = oUser.Substring(oUser.IndexOf("\") + 1)
-            Dim oFound = oConnection.Search(BaseDn(oConnection), LdapConnection.SCOPE_SUB, $"(sAMAccountName={EscapeFilterValue(oName)})", {"1.1"}, False)
-            If oFound.hasMore() Then oUser = oFound.next().DN
-        End If
-        ' A domain controller refuses a named bind with an empty password (LDAP takes it as anonymous) and a
-        ' disabled account's bind (userAccountControl bit 2, ACCOUNTDISABLE), as invalid credentials.
-        Dim oRefused = Not String.IsNullOrEmpty(oUser) AndAlso String.IsNullOrEmpty(Password)
-        If Not oRefused Then
-            oConnection.Bind(LdapConnection.Ldap_V3, oUser, CStr(Password))
-            If Not String.IsNullOrEmpty(oUser) Then
-                Dim oControl = oConnection.Read(oUser, {"userAccountControl"}).getAttribute("userAccountControl")
-                oRefused = oControl IsNot Nothing AndAlso (CInt(oControl.StringValue) And 2) <> 0
+        Try
+            Dim oUser As String = Username
+            If Not String.IsNullOrEmpty(oUser) AndAlso Not oUser.Contains("=") Then
+                Dim oName = oUser.Substring(oUser.IndexOf("\") + 1)
+                Dim oFound = oConnection.Search(BaseDn(oConnection), LdapConnection.SCOPE_SUB, $"(sAMAccountName={EscapeFilterValue(oName)})", {"1.1"}, False)
+                If oFound.hasMore() Then oUser = oFound.next().DN
             End If
-        End If
-        If oRefused Then
-            oConnection.Disconnect()
-            Throw New LdapException("Invalid Credentials", LdapException.INVALID_CREDENTIALS, Nothing)
-        End If
+            ' A domain controller refuses a named bind with an empty password (LDAP takes it as anonymous) and a
+            ' disabled account's bind (userAccountControl bit 2, ACCOUNTDISABLE), as invalid credentials.
+            Dim oRefused = Not String.IsNullOrEmpty(oUser) AndAlso String.IsNullOrEmpty(Password)
+            If Not oRefused Then
+                oConnection.Bind(LdapConnection.Ldap_V3, oUser, CStr(Password))
+                If Not String.IsNullOrEmpty(oUser) Then
+                    Dim oControl = oConnection.Read(oUser, {"userAccountControl"}).getAttribute("userAccountControl")
+                    oRefused = oControl IsNot Nothing AndAlso (CInt(oControl.StringValue) And 2) <> 0
+                End If
+            End If
+            If oRefused Then Throw New LdapException("Invalid Credentials", LdapException.INVALID_CREDENTIALS, Nothing)
+        Catch
+            Close(oConnection)
+            Throw
+        End Try
         Return oConnection
     End Function
 

@@ -66,7 +66,7 @@ Public Class DirectorySearcher
                 oResults.Add(oResult)
             Loop
         Finally
-            oConnection.Disconnect()
+            DirectoryEntry.Close(oConnection)
         End Try
         Return oResults
     End Function
