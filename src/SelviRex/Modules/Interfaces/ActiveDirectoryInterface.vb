@@ -88,18 +88,8 @@ Namespace Global.SelviRex.Modules.Interfaces
                 ' A DirectoryEntry does not contact the server when it is constructed.
                 ' RefreshCache forces the bind, so bad credentials or an unreachable path surface
                 ' here.
-                Try
-                    root.RefreshCache()
-                Catch
-                    root.Dispose()
-                    Throw
-                End Try
-
                 ' _rootNode is set only after a successful bind. Until then it stays Nothing.
-                If Me._rootNode IsNot Nothing Then
-                    Me._rootNode.Dispose()
-                End If
-                Me._rootNode = root
+                BindRootNode(root)
 
                 Return True
             Catch a As Exception
@@ -113,17 +103,7 @@ Namespace Global.SelviRex.Modules.Interfaces
         Public Function Authenticate(Username As String, Password As String) As Boolean
             Try
                 Dim root As DirectoryEntry = GetRootNode(Username, Password)
-                Try
-                    root.RefreshCache()
-                Catch
-                    root.Dispose()
-                    Throw
-                End Try
-
-                If Me._rootNode IsNot Nothing Then
-                    Me._rootNode.Dispose()
-                End If
-                Me._rootNode = root
+                BindRootNode(root)
 
                 Return True
             Catch a As Exception
@@ -133,6 +113,22 @@ Namespace Global.SelviRex.Modules.Interfaces
                 Return False
             End Try
         End Function
+
+        ''' <summary>
+        ''' Binds Root. A root that fails to bind is disposed; one that binds replaces _rootNode, and the
+        ''' previous root is disposed.
+        ''' </summary>
+        Private Sub BindRootNode(Root As DirectoryEntry)
+            Try
+                Root.RefreshCache()
+            Catch
+                Root.Dispose()
+                Throw
+            End Try
+
+            Me._rootNode?.Dispose()
+            Me._rootNode = Root
+        End Sub
 
         Public Function ListGroups(Optional Query As String = DEFAULT_GROUP_FILTER) As List(Of ADGroup)
             ' This relies on _rootNode, which is Nothing until Authenticate has succeeded.
