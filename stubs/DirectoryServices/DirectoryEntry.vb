@@ -35,7 +35,7 @@ Public Class DirectoryEntry
         Try
             oConnection.Read(BaseDn(oConnection))
         Finally
-            Close(oConnection)
+            Unbind(oConnection)
         End Try
     End Sub
 
@@ -43,7 +43,7 @@ Public Class DirectoryEntry
     ''' Ends the session with an unbind and leaves closing the socket to the server. Disconnect would close the
     ''' stream under the library's reader thread, which may then fail outside any handler and end the process.
     ''' </summary>
-    Friend Shared Sub Close(Connection As LdapConnection)
+    Friend Shared Sub Unbind(Connection As LdapConnection)
         Connection.SendRequest(New LdapUnbindRequest(Nothing), Nothing)
     End Sub
 
@@ -108,7 +108,7 @@ Public Class DirectoryEntry
             End If
             If oRefused Then Throw New LdapException("Invalid Credentials", LdapException.INVALID_CREDENTIALS, Nothing)
         Catch
-            Close(oConnection)
+            Unbind(oConnection)
             Throw
         End Try
         Return oConnection

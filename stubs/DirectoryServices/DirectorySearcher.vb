@@ -66,7 +66,7 @@ Public Class DirectorySearcher
                 oResults.Add(oResult)
             Loop
         Finally
-            DirectoryEntry.Close(oConnection)
+            DirectoryEntry.Unbind(oConnection)
         End Try
         Return oResults
     End Function
